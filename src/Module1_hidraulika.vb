@@ -2,7 +2,7 @@
 ''' Module members are shared across the whole program. Numeric fields start at 0 and String fields
 ''' at Nothing until code assigns them.
 ''' </summary>
-Module Module1_hidraulika
+Public Module Module1_hidraulika
 
     'SK
     Public BROJ_STAN_IDENT_SK As Integer
